@@ -76,11 +76,6 @@ Public Class JalvaLia
             ' The header and detail are both fetched for the sending store, using the transfer
             ' date, number, series and receiving store.
             Output = Web.Util4TOPrint.ToPrintHelper.GetTransferOutCopyHeader4Print(Con, ParamHash, Precision, PrecisionQty)
-            ParamHash.Add("ToDate", Print_TransactionDate)
-            ParamHash.Add("ToNumber", Print_TransactionNumber)
-            ParamHash.Add("ToStore", Print_ToStoreCode)
-            ParamHash.Add("FromStore", Print_StoreCode)
-            ParamHash.Add("ToSeries", Print_TransactionSeries)
             OutputForDetail = Web.Util4TOPrint.ToPrintHelper.GetTransferOutCopyDetail4Print(Con, ParamHash, 0, Precision, PrecisionQty)
 
             'Sort the product lines by product name
