@@ -35,12 +35,9 @@ Namespace Global.Fennoren.Web.Help
             Try
                 Using Con As System.Data.Common.DbConnection = GetConnection()
                     Con.Open()
-                    Dim Cmd As System.Data.Common.DbCommand = Con.CreateCommand()
-                    Cmd.CommandText = ProcedureName
+                    ' The one parameter has no name, so it is passed by position.
+                    Dim Cmd As System.Data.Common.DbCommand = CreateCommand(Con, ProcedureName, "", Value)
                     Cmd.CommandType = CommandType.StoredProcedure
-                    Dim Param As System.Data.Common.DbParameter = Cmd.CreateParameter()
-                    Param.Value = Value
-                    Cmd.Parameters.Add(Param)
                     Return Convert.ToString(Cmd.ExecuteScalar())
                 End Using
             Catch ex As Exception
