@@ -227,7 +227,6 @@ Public Class JalvaLia
             rd.CellExpDate.DataBindings.Add("Text", ds1, "ProductDetail.ExpiryDate")
             rd.cellPUnit.DataBindings.Add("Text", ds1, "ProductDetail.PurchaseUnit")
             rd.CellQty.DataBindings.Add("Text", ds1, "ProductDetail.Quantity")
-            rd.CellMRP.DataBindings.Add("Text", ds1, "ProductDetail.MRP")
             rd.cellMRPValue.DataBindings.Add("Text", ds1, "ProductDetail.MRPTotal")
 
             ' An option value of -1 means the option is switched on.
@@ -273,6 +272,9 @@ Public Class JalvaLia
             Return rd
         Catch ex As Exception
             Throw ex
+        Finally
+            ' The connection opened above goes back to the pool, whether the print was built or not.
+            If Con IsNot Nothing Then Con.Close()
         End Try
 
     End Function

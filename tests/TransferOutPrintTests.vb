@@ -78,6 +78,16 @@ Public Class TransferOutPrintTests
     End Sub
 
     <Fact>
+    Public Sub RepeatedPrintsGiveTheirConnectionsBack()
+        Seed(151, 152, "", "")
+
+        ' One print more than the 100 connections of the pool.
+        For Count As Integer = 1 To 101
+            Assert.Equal("TO125", CreatePrint(151, 152).lblTONo.Text)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub EmptyAddressLinesAndRemarksLeaveNoText()
         Seed(121, 122, "", "")
         Dim Report As RJalvaLia = CreatePrint(121, 122)
