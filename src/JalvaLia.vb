@@ -82,17 +82,17 @@ Public Class JalvaLia
             Dim DetailXml As String = OutputForDetail
             Dim DetailDoc As System.Xml.Linq.XDocument
             DetailDoc = System.Xml.Linq.XDocument.Parse(DetailXml)
-            Dim Output2 As System.Xml.Linq.XDocument = New System.Xml.Linq.XDocument()
+            Dim SortedDetailDoc As System.Xml.Linq.XDocument = New System.Xml.Linq.XDocument()
             ' Adding an element that already has a parent puts a copy into the new document. The
             ' next line therefore empties only the copy, and DetailDoc still holds every product
             ' line to be sorted into it.
-            Output2.Add(DetailDoc.Root)
-            Output2.Root.RemoveNodes()
+            SortedDetailDoc.Add(DetailDoc.Root)
+            SortedDetailDoc.Root.RemoveNodes()
             ' Lines are sorted by the ProductName string, and OrderBy keeps equal names in their
             ' original order. A line without a ProductName attribute makes Value throw.
-            Output2.Root.Add(DetailDoc.Root.Elements().OrderBy(Function(el) el.Attribute("ProductName").Value))
+            SortedDetailDoc.Root.Add(DetailDoc.Root.Elements().OrderBy(Function(el) el.Attribute("ProductName").Value))
             DetailDoc.ToString()
-            Output2.ToString()
+            SortedDetailDoc.ToString()
 
             Dim StoreDetails As String
             Dim StoreDetailsDoc As System.Xml.XmlDocument
@@ -123,28 +123,28 @@ Public Class JalvaLia
             FromStoreGstNo = StoreDetailsNode.Attributes("GSTNumber").Value
 
             Dim ToStore As String
-            Dim fStoreDetails As String
-            Dim fStoreDetailsDoc As System.Xml.XmlDocument
-            Dim fStoreDetailsNode As System.Xml.XmlNode
+            Dim ToStoreDetails As String
+            Dim ToStoreDetailsDoc As System.Xml.XmlDocument
+            Dim ToStoreDetailsNode As System.Xml.XmlNode
 
-            fStoreDetails = Web.Help.Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_ToStoreCode)
-            If fStoreDetails.Contains("<StoreDetails>") Then
-                fStoreDetailsDoc = New System.Xml.XmlDocument
-                fStoreDetailsDoc.LoadXml(fStoreDetails)
+            ToStoreDetails = Web.Help.Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", Print_ToStoreCode)
+            If ToStoreDetails.Contains("<StoreDetails>") Then
+                ToStoreDetailsDoc = New System.Xml.XmlDocument
+                ToStoreDetailsDoc.LoadXml(ToStoreDetails)
             Else
-                Throw New ApplicationException(fStoreDetails & "-" & "ssp_GetStoreDetails4PrintOut")
+                Throw New ApplicationException(ToStoreDetails & "-" & "ssp_GetStoreDetails4PrintOut")
             End If
-            fStoreDetailsNode = fStoreDetailsDoc.SelectSingleNode("//StoreDetails/Store")
+            ToStoreDetailsNode = ToStoreDetailsDoc.SelectSingleNode("//StoreDetails/Store")
 
-            toAdd1 = fStoreDetailsNode.Attributes("Address1").Value
-            toAdd2 = fStoreDetailsNode.Attributes("Address2").Value
-            toAdd3 = fStoreDetailsNode.Attributes("Address3").Value
-            ToStore = fStoreDetailsNode.Attributes("StoreName").Value
-            ToTinNo = fStoreDetailsNode.Attributes("TINNumber").Value
-            toLicenseNo = fStoreDetailsNode.Attributes("DLNumber").Value
-            toPh = fStoreDetailsNode.Attributes("LandLine").Value
-            Tostr = fStoreDetailsNode.Attributes("StoreName").Value
-            ToGstNo = fStoreDetailsNode.Attributes("GSTNumber").Value
+            toAdd1 = ToStoreDetailsNode.Attributes("Address1").Value
+            toAdd2 = ToStoreDetailsNode.Attributes("Address2").Value
+            toAdd3 = ToStoreDetailsNode.Attributes("Address3").Value
+            ToStore = ToStoreDetailsNode.Attributes("StoreName").Value
+            ToTinNo = ToStoreDetailsNode.Attributes("TINNumber").Value
+            toLicenseNo = ToStoreDetailsNode.Attributes("DLNumber").Value
+            toPh = ToStoreDetailsNode.Attributes("LandLine").Value
+            Tostr = ToStoreDetailsNode.Attributes("StoreName").Value
+            ToGstNo = ToStoreDetailsNode.Attributes("GSTNumber").Value
 
             Dim HeaderDoc As System.Xml.XmlDocument
             HeaderDoc = New System.Xml.XmlDocument
@@ -159,46 +159,46 @@ Public Class JalvaLia
             ' expressions can format amounts the same way.
             rd.Parameters("Precision").Value = Precision
             'to store address 
-            Dim sbFromAddress As System.Text.StringBuilder = New System.Text.StringBuilder()
+            Dim sbToAddress As System.Text.StringBuilder = New System.Text.StringBuilder()
             ' Each non-empty address line of the receiving store ends with a newline. The first
             ' two lines also end with " ,". Empty lines are skipped without leaving a blank row.
             If toAdd1 <> "" Then
-                sbFromAddress.Append(toAdd1 & " ,")
-                sbFromAddress.Append(vbNewLine)
+                sbToAddress.Append(toAdd1 & " ,")
+                sbToAddress.Append(vbNewLine)
             End If
             If toAdd2 <> "" Then
-                sbFromAddress.Append(toAdd2 & " ,")
-                sbFromAddress.Append(vbNewLine)
+                sbToAddress.Append(toAdd2 & " ,")
+                sbToAddress.Append(vbNewLine)
             End If
             If toAdd3 <> "" Then
-                sbFromAddress.Append(toAdd3)
-                sbFromAddress.Append(vbNewLine)
+                sbToAddress.Append(toAdd3)
+                sbToAddress.Append(vbNewLine)
 
             End If
-            rd.CellToStore.Text = sbFromAddress.ToString
+            rd.CellToStore.Text = sbToAddress.ToString
             rd.cellToStoreBrandName.Text = Tostr
             'FromStore
-            Dim sbtoAdd As System.Text.StringBuilder = New System.Text.StringBuilder()
+            Dim sbFromAddress As System.Text.StringBuilder = New System.Text.StringBuilder()
             ' The sending store's name is on the first line, and its address parts run together on
             ' one line. A non-empty pincode is added after a dash, e.g. "Address1 ,Address2
             ' ,Address3-123456".
-            sbtoAdd.Append(FromStorenew)
-            sbtoAdd.Append(vbNewLine)
+            sbFromAddress.Append(FromStorenew)
+            sbFromAddress.Append(vbNewLine)
             If FromAdd1 <> "" Then
-                sbtoAdd.Append(FromAdd1 & " ,")
+                sbFromAddress.Append(FromAdd1 & " ,")
             End If
             If FromAdd2 <> "" Then
-                sbtoAdd.Append(FromAdd2 & " ,")
+                sbFromAddress.Append(FromAdd2 & " ,")
             End If
             If FromAdd3 <> "" Then
-                sbtoAdd.Append(FromAdd3)
+                sbFromAddress.Append(FromAdd3)
             End If
             ' The pincode is read only for the sending store. The receiving store's address has no
             ' pincode.
             If Not StoreDetailsNode.Attributes("Pincode").Value = "" Then
-                sbtoAdd.Append("-" & StoreDetailsNode.Attributes("Pincode").Value)
+                sbFromAddress.Append("-" & StoreDetailsNode.Attributes("Pincode").Value)
             End If
-            rd.CellFromStore.Text = sbtoAdd.ToString
+            rd.CellFromStore.Text = sbFromAddress.ToString
             rd.cellFDlno.Text = FromLicenseNo
             rd.cellFGSTNO.Text = FromStoreGstNo
             rd.cellTGSTNO.Text = ToGstNo
@@ -213,7 +213,7 @@ Public Class JalvaLia
             ' The DataSet is filled from the sorted copy, not from OutputForDetail, so report rows
             ' come out in product-name order.
             Dim objStringReader As System.IO.StringReader = _
-                New System.IO.StringReader(Output2.ToString())
+                New System.IO.StringReader(SortedDetailDoc.ToString())
             ds1.ReadXml(objStringReader)
             ' The binding paths below use "ProductDetail.<column>", so they depend on this data
             ' member and on the row elements inferred by ReadXml.
