@@ -28,7 +28,7 @@ Public Class JalvaLia
     ''' </summary>
     Public Function CreatePrint() As Object Implements ITOPrint.CreatePrint
         Try
-            Con = CType(Web.Help.Helper.GetConnection, System.Data.Common.DbConnection)
+            Con = Web.Help.Helper.GetConnection
             ' The connection is opened only if it is not already open. The same connection then
             ' serves the store, precision, option and header lookups.
             If Con.State <> ConnectionState.Open Then Con.Open()
@@ -64,8 +64,6 @@ Public Class JalvaLia
 
             Dim OptionValue As Integer, StoreOptionValue As Integer, Quantityindicator As Integer
 
-            Dim FromStoreCode As Integer = Print_StoreCode
-
             Dim ParamHash As Hashtable
             ParamHash = New Hashtable
             ParamHash.Add("ToDate", Print_TransactionDate)
@@ -79,9 +77,8 @@ Public Class JalvaLia
             OutputForDetail = Web.Util4TOPrint.ToPrintHelper.GetTransferOutCopyDetail4Print(Con, ParamHash, 0, Precision, PrecisionQty)
 
             'Sort the product lines by product name
-            Dim DetailXml As String = OutputForDetail
             Dim DetailDoc As System.Xml.Linq.XDocument
-            DetailDoc = System.Xml.Linq.XDocument.Parse(DetailXml)
+            DetailDoc = System.Xml.Linq.XDocument.Parse(OutputForDetail)
             Dim SortedDetailDoc As System.Xml.Linq.XDocument = New System.Xml.Linq.XDocument()
             ' Adding an element that already has a parent puts a copy into the new document. The
             ' next line therefore empties only the copy, and DetailDoc still holds every product
@@ -91,8 +88,6 @@ Public Class JalvaLia
             ' Lines are sorted by the ProductName string, and OrderBy keeps equal names in their
             ' original order. A line without a ProductName attribute makes Value throw.
             SortedDetailDoc.Root.Add(DetailDoc.Root.Elements().OrderBy(Function(el) el.Attribute("ProductName").Value))
-            DetailDoc.ToString()
-            SortedDetailDoc.ToString()
 
             Dim StoreDetails As String
             Dim StoreDetailsDoc As System.Xml.XmlDocument
@@ -217,8 +212,8 @@ Public Class JalvaLia
             ds1.ReadXml(objStringReader)
             ' The binding paths below use "ProductDetail.<column>", so they depend on this data
             ' member and on the row elements inferred by ReadXml.
-            CType(rd, DevExpress.XtraReports.UI.XtraReportBase).DataSource = ds1
-            CType(rd, DevExpress.XtraReports.UI.XtraReportBase).DataMember = "ProductDetail"
+            rd.DataSource = ds1
+            rd.DataMember = "ProductDetail"
 
             'BIND DATA  
             rd.cellPCode.DataBindings.Add("Text", ds1, "ProductDetail.ProductCode")
@@ -230,12 +225,12 @@ Public Class JalvaLia
             rd.cellMRPValue.DataBindings.Add("Text", ds1, "ProductDetail.MRPTotal")
 
             ' An option value of -1 means the option is switched on.
-            Quantityindicator = Web.Help.Helper.GetOptionValue(OptionGroup.Print, PrintOption.IndicatorForSingleQuantity, Convert.ToInt32(FromStoreCode), Con)
+            Quantityindicator = Web.Help.Helper.GetOptionValue(OptionGroup.Print, PrintOption.IndicatorForSingleQuantity, Print_StoreCode, Con)
 
             ' The UnitMrpInsteadOfMrp option is read only when the single-quantity indicator is
             ' on. Otherwise the MRP column keeps its designer caption and shows MRP.
             If (Quantityindicator = -1) Then
-                StoreOptionValue = Web.Help.Helper.GetOptionValue(OptionGroup.Print, PrintOption.UnitMrpInsteadOfMrp, Convert.ToInt32(FromStoreCode), Con)
+                StoreOptionValue = Web.Help.Helper.GetOptionValue(OptionGroup.Print, PrintOption.UnitMrpInsteadOfMrp, Print_StoreCode, Con)
 
                 If StoreOptionValue = -1 Then
                     rd.CellMrpcaption.Text = "UnitMRP"
